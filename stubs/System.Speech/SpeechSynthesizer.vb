@@ -66,7 +66,7 @@ Namespace Global.System.Speech.Synthesis
         Public Sub SelectVoice(ByVal name As String)
             Dim found = installed.Find(Function(v) v.VoiceInfo.Name = name)
             If found Is Nothing Then
-                Throw New ArgumentException("Cannot set voice. No matching voice is installed or the voice was disabled.", "name")
+                Throw New ArgumentException("No installed voice is named " & name & ".", "name")
             End If
             currentVoice = found.VoiceInfo
         End Sub
