@@ -7,7 +7,7 @@ Public Class Voice_Settings
 
     Private Sub GetInstalledVoices()
         ' Put together the list of installed voices
-        Dim voiceInfo As VoiceInfo = voices(0).VoiceInfo
+        Dim voiceInfo As VoiceInfo = Nothing
         For Each voice As InstalledVoice In voices
             voiceInfo = voice.VoiceInfo
             ComboBox1.Items.Add(voiceInfo.Name.ToString)

@@ -152,6 +152,15 @@ Public Class GameTests
         Dim cancelled = SetVoice(voices.First(Function(name) name <> voice), -1, False)
         Assert.Equal("-1 (Default)", cancelled.Label3.Text)
         inForce()
+        ' No installed voice in the current culture: the dialog still opens and OK saves the speed.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(If(culture.Name = "fr-FR", "de-DE", "fr-FR"))
+        Try
+            Assert.Empty(SetVoice(Nothing, -rate, True).ComboBox1.Items)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal(-rate, Main.Talk.Rate)
     End Sub
 
     <Fact>
