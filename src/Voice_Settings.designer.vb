@@ -2,12 +2,15 @@
 Partial Class Voice_Settings
     Inherits System.Windows.Forms.Form
 
-    'Form overrides dispose to clean up the component list.
+    'Form overrides dispose to clean up the component list and the synthesizer.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
+            End If
+            If disposing Then
+                pTalk.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

@@ -18,6 +18,7 @@ Public Class Voice_Settings
 
     Private Sub Voice_Settings_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim pTalk As New System.Speech.Synthesis.SpeechSynthesizer
+        pTalk.Dispose()
 
         Call GetInstalledVoices()
         ' The slider accepts only -10 to 10, which is the same range as SpeechSynthesizer.Rate.

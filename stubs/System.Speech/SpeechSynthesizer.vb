@@ -36,6 +36,8 @@ Namespace Global.System.Speech.Synthesis
     End Class
 
     Public Class SpeechSynthesizer
+        Implements IDisposable
+
         ' Two voices in the current culture, so a voice list has a choice.
         Private Shared ReadOnly installed As New List(Of InstalledVoice) From {
             New InstalledVoice(New VoiceInfo("Stand-in Voice 1", CultureInfo.CurrentCulture)),
@@ -81,6 +83,10 @@ Namespace Global.System.Speech.Synthesis
 
         ' Each text is written out whole as SpeakAsync is called, so nothing is left to cancel.
         Public Sub SpeakAsyncCancelAll()
+        End Sub
+
+        ' Holds no audio device or other resource, so there is nothing to release.
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 End Namespace
