@@ -87,7 +87,7 @@ Public Class Main
         End If
 
         ' userChoice stays 0 until one of the three choice buttons sets it to 1, 2 or 3.
-        If userChoice = "0" Then
+        If userChoice = 0 Then
             MessageBox.Show("Please chose rock, paper, or scissors.")
         Else
             ' Randomize seeds Rnd from the system timer, so each run does not repeat the same
@@ -196,7 +196,7 @@ Public Class Main
         If My.Settings.ShowColor = True Then
             ' This is a light red (255, 192, 192), used only when ShowColor is on. Ties set no
             ' colour.
-            Win_Loose.BackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+            Win_Loose.BackColor = Color.FromArgb(255, 192, 192)
         End If
     End Sub
 
