@@ -7,24 +7,19 @@ Public Class Voice_Settings
 
     Private Sub GetInstalledVoices()
         ' Put together the list of installed voices
-        Dim voiceInfo As VoiceInfo = Nothing
         For Each voice As InstalledVoice In voices
-            voiceInfo = voice.VoiceInfo
-            ComboBox1.Items.Add(voiceInfo.Name.ToString)
+            ComboBox1.Items.Add(voice.VoiceInfo.Name)
         Next
         ' Display the current speaking rate of the speech synthesizer
         SpeedTrackBar.Value = My.Settings.Rate
     End Sub
 
     Private Sub Voice_Settings_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim pTalk As New System.Speech.Synthesis.SpeechSynthesizer
-        pTalk.Dispose()
-
         Call GetInstalledVoices()
         ' The slider accepts only -10 to 10, which is the same range as SpeechSynthesizer.Rate.
         SpeedTrackBar.Value = My.Settings.Rate
-        ' Sets the field, not the local above, so OK saves the loaded rate even if the slider is
-        ' never moved.
+        ' Sets the dialog's synthesizer, so OK saves the loaded rate even if the slider is never
+        ' moved.
         Me.pTalk.Rate = SpeedTrackBar.Value
         If SpeedTrackBar.Value = -1 Then
             Label3.Text = SpeedTrackBar.Value.ToString + " (Default)"
@@ -49,8 +44,8 @@ Public Class Voice_Settings
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         For Each voice As InstalledVoice In voices
             ' The list holds names only, so the chosen voice is found by matching its name.
-            If (voice.VoiceInfo.Name.ToString = CStr(ComboBox1.SelectedItem)) Then
-                pTalk.SelectVoice(voice.VoiceInfo.Name.ToString)
+            If (voice.VoiceInfo.Name = CStr(ComboBox1.SelectedItem)) Then
+                pTalk.SelectVoice(voice.VoiceInfo.Name)
                 Exit For
             End If
         Next
