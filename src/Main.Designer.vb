@@ -28,12 +28,12 @@ Partial Class Main
         Me.ReportABugToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.VeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.StatisticsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.GetSupportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.GetLatestVersonToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.GetLatestVersionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Rockbutt = New System.Windows.Forms.Button
         Me.Paperbutt = New System.Windows.Forms.Button
         Me.Scissorsbut = New System.Windows.Forms.Button
@@ -51,7 +51,7 @@ Partial Class Main
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.VeToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ViewToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(347, 24)
@@ -82,12 +82,12 @@ Partial Class Main
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(144, 22)
         Me.ExitToolStripMenuItem.Text = "Exit"
         '
-        'VeToolStripMenuItem
+        'ViewToolStripMenuItem
         '
-        Me.VeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SettingsToolStripMenuItem, Me.StatisticsToolStripMenuItem})
-        Me.VeToolStripMenuItem.Name = "VeToolStripMenuItem"
-        Me.VeToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
-        Me.VeToolStripMenuItem.Text = "View"
+        Me.ViewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SettingsToolStripMenuItem, Me.StatisticsToolStripMenuItem})
+        Me.ViewToolStripMenuItem.Name = "ViewToolStripMenuItem"
+        Me.ViewToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.ViewToolStripMenuItem.Text = "View"
         '
         'StatisticsToolStripMenuItem
         '
@@ -97,7 +97,7 @@ Partial Class Main
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetSupportToolStripMenuItem, Me.GetLatestVersonToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetSupportToolStripMenuItem, Me.GetLatestVersionToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
         Me.HelpToolStripMenuItem.Text = "Help"
@@ -114,11 +114,11 @@ Partial Class Main
         Me.GetSupportToolStripMenuItem.Size = New System.Drawing.Size(168, 22)
         Me.GetSupportToolStripMenuItem.Text = "Get Support"
         '
-        'GetLatestVersonToolStripMenuItem
+        'GetLatestVersionToolStripMenuItem
         '
-        Me.GetLatestVersonToolStripMenuItem.Name = "GetLatestVersonToolStripMenuItem"
-        Me.GetLatestVersonToolStripMenuItem.Size = New System.Drawing.Size(168, 22)
-        Me.GetLatestVersonToolStripMenuItem.Text = "Get Latest Version"
+        Me.GetLatestVersionToolStripMenuItem.Name = "GetLatestVersionToolStripMenuItem"
+        Me.GetLatestVersionToolStripMenuItem.Size = New System.Drawing.Size(168, 22)
+        Me.GetLatestVersionToolStripMenuItem.Text = "Get Latest Version"
         '
         'Rockbutt
         '
@@ -239,7 +239,7 @@ Partial Class Main
     Friend WithEvents Paperbutt As System.Windows.Forms.Button
     Friend WithEvents Scissorsbut As System.Windows.Forms.Button
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatisticsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -250,7 +250,7 @@ Partial Class Main
     Friend WithEvents Gobutt As System.Windows.Forms.Button
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents GetSupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetLatestVersonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetLatestVersionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReportABugToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -40,11 +40,11 @@ Public Class Main
         Process.Start("iexplore.exe", "http://www.codeplex.com/RPS/Thread/List.aspx")
     End Sub
 
-    Private Sub GetLatestVersonToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetLatestVersonToolStripMenuItem.Click
+    Private Sub GetLatestVersionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetLatestVersionToolStripMenuItem.Click
         Process.Start("iexplore.exe", "http://www.codeplex.com/Release/ProjectReleases.aspx?Projectname=RPS")
     End Sub
 
-    Private Sub ReportABugToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportABugToolStripMenuItem.Click
+    Private Sub ReportABugToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportABugToolStripMenuItem.Click
         Process.Start("iexplore.exe", "http://www.codeplex.com/RPS/WorkItem/List.aspx")
     End Sub
 

@@ -172,7 +172,7 @@ Public Class GameTests
         Process.Start("chmod", "+x " & IO.Path.Combine(folder, "iexplore.exe")).WaitForExit()
         Environment.SetEnvironmentVariable("PATH", folder & ":" & Environment.GetEnvironmentVariable("PATH"))
         Main.GetSupportToolStripMenuItem.PerformClick()
-        Main.GetLatestVersonToolStripMenuItem.PerformClick()
+        Main.GetLatestVersionToolStripMenuItem.PerformClick()
         Main.ReportABugToolStripMenuItem.PerformClick()
         Dim waited = Stopwatch.StartNew()
         While (Not IO.File.Exists(log) OrElse IO.File.ReadAllLines(log).Length < 3) AndAlso waited.ElapsedMilliseconds < 10000
